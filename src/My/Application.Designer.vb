@@ -11,7 +11,6 @@ Namespace My
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = true
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-            Me.UseCompatibleTextRendering = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -23,6 +22,6 @@ Namespace My
     Public Class ApplyHighDpiModeEventArgs
         Inherits Global.System.EventArgs
         
-        Public Property HighDpiMode As Global.System.Windows.Forms.HighDpiMode
+        Public Property HighDpiMode As Integer
     End Class
 End Namespace
