@@ -11,6 +11,27 @@ Partial Class frmMain
         End Try
     End Sub
 
+    Private Sub InitializeComponent()
+        ListView1 = New ListView With {.View = View.Details, .Width = 780, .Height = 300}
+        ColumnHeader1 = ListView1.Columns.Add("Article", 200)
+        ColumnHeader2 = ListView1.Columns.Add("Status", 90)
+        ColumnHeader3 = ListView1.Columns.Add("Price", 80)
+        ColumnHeader4 = ListView1.Columns.Add("Number", 70)
+        ColumnHeader5 = ListView1.Columns.Add("Checked", 130)
+        ColumnHeader6 = ListView1.Columns.Add("Link", 200)
+        Button1 = New Button With {.Text = "Check", .Top = 310}
+        Button2 = New Button With {.Text = "Settings", .Left = 80, .Top = 310}
+        Timer1 = New Timer
+        Label1 = New Label With {.Text = "Next check:", .Left = 170, .Top = 315}
+        lblNext = New Label With {.AutoSize = True, .Left = 270, .Top = 315}
+        LinkLabel1 = New LinkLabel With {.Text = "http://localhost:8080/shop.html", .AutoSize = True, .Top = 340}
+        LinkLabel2 = New LinkLabel With {.Text = "https://pushover.net", .AutoSize = True, .Left = 300, .Top = 340}
+        Controls.AddRange({ListView1, Button1, Button2, Label1, lblNext, LinkLabel1, LinkLabel2})
+        Text = "BB Availability Check"
+        Width = 800
+        Height = 400
+    End Sub
+
     'Required by the Windows Form Designer
     Friend WithEvents ListView1 As ListView
     Friend WithEvents ColumnHeader1 As ColumnHeader

@@ -13,4 +13,22 @@ Public Class frmMain
         Application.SetCompatibleTextRenderingDefault(False)
         Application.Run(New frmMain)
     End Sub
+
+    Private Sub Check() Handles MyBase.Load, Button1.Click, Timer1.Tick
+        Try
+            Timer1.Interval = frmSettings.nudIntervall.Value * 60000
+            Timer1.Start()
+            Dim web As New Net.WebClient
+            For Each m As Match In Regex.Matches(web.DownloadString(LinkLabel1.Text), "<div class=""(\w+)"" id=""(.*?)""><a href=""(.*?)"">(.*?)</a>([^<]*)</div>")
+                Dim state As Availability
+                If Not [Enum].TryParse(m.Groups(1).Value, state) Then state = Availability.Issue
+                Dim number = m.Groups(2).Value, name = m.Groups(4).Value
+                ListView1.Items.RemoveByKey(number)
+                ListView1.Items.Add(New ListViewItem({name, state.ToString, m.Groups(5).Value, number, Now, m.Groups(3).Value}) With {.Name = number, .Tag = state})
+            Next
+            lblNext.Text = Now.AddMilliseconds(Timer1.Interval).ToShortTimeString
+        Catch ex As Exception
+            lblNext.Text = ex.Message
+        End Try
+    End Sub
 End Class
