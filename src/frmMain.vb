@@ -31,4 +31,10 @@ Public Class frmMain
             lblNext.Text = ex.Message
         End Try
     End Sub
+
+    Private Sub Button2_Click() Handles Button2.Click
+        frmSettings.ShowDialog()
+        frmSettings.Dispose()
+        Check()
+    End Sub
 End Class
