@@ -22,7 +22,10 @@ Public Class frmMain
             For Each m As Match In Regex.Matches(web.DownloadString(LinkLabel1.Text), "<div class=""(\w+)"" id=""(.*?)""><a href=""(.*?)"">(.*?)</a>([^<]*)</div>")
                 Dim state As Availability
                 If Not [Enum].TryParse(m.Groups(1).Value, state) Then state = Availability.Issue
-                Dim number = m.Groups(2).Value, name = m.Groups(4).Value
+                Dim number = m.Groups(2).Value, name = m.Groups(4).Value, old = ListView1.Items(number)
+                If state = Availability.Available AndAlso (old Is Nothing OrElse old.Tag <> state) AndAlso frmSettings.chkPush.Checked Then
+                    web.UploadValues(GetSetting(ProductName, "Settings", "PushUrl", "https://api.pushover.net/1/messages.json"), New Specialized.NameValueCollection From {{"token", frmSettings.txtToken.Text}, {"user", frmSettings.txtUser.Text}, {"message", name & " is available"}})
+                End If
                 ListView1.Items.RemoveByKey(number)
                 ListView1.Items.Add(New ListViewItem({name, state.ToString, m.Groups(5).Value, number, Now, m.Groups(3).Value}) With {.Name = number, .Tag = state})
             Next
