@@ -28,8 +28,7 @@ Partial Class frmMain
         LinkLabel2 = New LinkLabel With {.Text = "https://pushover.net", .AutoSize = True, .Left = 300, .Top = 340}
         Controls.AddRange({ListView1, Button1, Button2, Label1, lblNext, LinkLabel1, LinkLabel2})
         Text = "BB Availability Check"
-        Width = 800
-        Height = 400
+        AutoSize = True
     End Sub
 
     'Required by the Windows Form Designer

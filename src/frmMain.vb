@@ -40,4 +40,12 @@ Public Class frmMain
         frmSettings.Dispose()
         Check()
     End Sub
+
+    Private Sub Link_Clicked(sender As Object, e As EventArgs) Handles LinkLabel1.LinkClicked, LinkLabel2.LinkClicked
+        Try
+            Process.Start(sender.Text)
+        Catch
+            Process.Start("xdg-open", sender.Text)
+        End Try
+    End Sub
 End Class

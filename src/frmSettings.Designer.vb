@@ -26,8 +26,7 @@ Partial Class frmSettings
         Button3 = New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel, .Left = 195, .Top = 160}
         Controls.AddRange({Label1, nudIntervall, Label2, GroupBox1, Button1, Button3})
         Text = "Settings"
-        Width = 300
-        Height = 230
+        AutoSize = True
     End Sub
 
     'Required by the Windows Form Designer
